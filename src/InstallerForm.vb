@@ -27,10 +27,9 @@ Public Class InstallerForm
             carnets.Close()
             ingresados = Nothing
             carnets = Nothing
-            ' The source path is relative to the working directory. If the destination already
-            ' exists, CopyFile throws, which skips the following steps and shows the error
-            ' message.
-            My.Computer.FileSystem.CopyFile("default.jpg", siguiente.rutainstalacion + "imagenes\default.jpg")
+            ' The source path is relative to the working directory. The image of the existing
+            ' install is overwritten; a missing source throws and shows the error message.
+            My.Computer.FileSystem.CopyFile("default.jpg", siguiente.rutainstalacion + "imagenes\default.jpg", True)
             siguiente.finalizar()
             Me.Hide()
             siguiente.Show()
