@@ -35,9 +35,9 @@ Public Class siguiente
             fic2.Close()
             fic = Nothing
             fic2 = Nothing
-            ' The relative source resolves against the current folder. Without an overwrite flag,
-            ' the copy throws if the target already exists.
-            My.Computer.FileSystem.CopyFile("default.jpg", rutainstalacion + "imagenes\default.jpg")
+            ' The relative source resolves against the current folder. An image already in the
+            ' target is overwritten.
+            My.Computer.FileSystem.CopyFile("default.jpg", rutainstalacion + "imagenes\default.jpg", True)
             finalizar()
         Catch ex As Exception
             MsgBox("Se se pudo instalar Carnet Facil Creador debido a permisos, quisas la imagen default.jpg no exista en la ruta actual para copiar", MsgBoxStyle.OkOnly, "Instalacion Erronea")

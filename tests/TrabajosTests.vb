@@ -165,6 +165,12 @@ Public Class TrabajosTests
         Assert.Equal("000", File.ReadAllText(ruta + "ingresados.txt"))
         Assert.Equal("", File.ReadAllText(ruta + "carnets.txt"))
         Assert.True(File.Exists(Path.Combine(ruta, "imagenes", "default.jpg")))
+        ' Installing again where an earlier install left the image.
+        Ejecutar(Sub()
+                     My.Forms.siguiente.Show()
+                     My.Forms.siguiente.ButtonX1.PerformClick()
+                     AssertFinalizado()
+                 End Sub)
     End Sub
 
     <Fact>
