@@ -34,7 +34,7 @@ Public Class InstallerForm
             Me.Hide()
             siguiente.Show()
         Catch ex As Exception
-            MsgBox("Se se pudo reparar la instalacion, quisas este utilizando windows seven", 0, "Instalacion Erronea")
+            MsgBox("Se se pudo reparar la instalacion, quisas este utilizando windows seven", MsgBoxStyle.OkOnly, "Instalacion Erronea")
         End Try
 #Enable Warning BC42015 ' Llamada ambigua a 'CreateDirectory'.
     End Sub
@@ -43,9 +43,9 @@ Public Class InstallerForm
 
         Try
             System.IO.Directory.Delete(siguiente.rutainstalacion, True)
-            MsgBox("programa desistalado con exito", 0, "Informacion de desistalacion")
+            MsgBox("programa desistalado con exito", MsgBoxStyle.OkOnly, "Informacion de desistalacion")
         Catch ex As Exception
-            MsgBox("El programa no se pudo desinstalar", 0, "Informacion de desistalacion")
+            MsgBox("El programa no se pudo desinstalar", MsgBoxStyle.OkOnly, "Informacion de desistalacion")
         End Try
         ' This runs whether or not the deletion succeeded.
         siguiente.finalizar()
