@@ -27,14 +27,14 @@ Public Class siguiente
             My.Computer.FileSystem.CreateDirectory(rutainstalacion + "imagenes")
             ' StreamWriter replaces existing files, so reinstalling resets ingresados.txt to "000"
             ' and empties carnets.txt.
-            Dim fic As New StreamWriter(rutainstalacion + "ingresados.txt")
-            Dim fic2 As New StreamWriter(rutainstalacion + "carnets.txt")
-            fic2.Write("")
-            fic.Write("000")
-            fic.Close()
-            fic2.Close()
-            fic = Nothing
-            fic2 = Nothing
+            Dim ingresados As New StreamWriter(rutainstalacion + "ingresados.txt")
+            Dim carnets As New StreamWriter(rutainstalacion + "carnets.txt")
+            carnets.Write("")
+            ingresados.Write("000")
+            ingresados.Close()
+            carnets.Close()
+            ingresados = Nothing
+            carnets = Nothing
             ' The relative source resolves against the current folder. An image already in the
             ' target is overwritten.
             My.Computer.FileSystem.CopyFile("default.jpg", rutainstalacion + "imagenes\default.jpg", True)
