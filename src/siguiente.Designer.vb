@@ -34,7 +34,7 @@ Partial Class siguiente
         Me.InstallPathLabel = New DevComponents.DotNetBar.LabelX()
         Me.UserLabel = New DevComponents.DotNetBar.LabelX()
         Me.ComputerNameLabel = New DevComponents.DotNetBar.LabelX()
-        Me.btnsegir = New DevComponents.DotNetBar.ButtonX()
+        Me.btnvolver = New DevComponents.DotNetBar.ButtonX()
         Me.panel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -171,22 +171,22 @@ Partial Class siguiente
         Me.ComputerNameLabel.TabIndex = 0
         Me.ComputerNameLabel.Text = "Nombre de computadora donde se instalara:"
         '
-        'btnsegir
+        'btnvolver
         '
-        Me.btnsegir.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.btnsegir.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
-        Me.btnsegir.Location = New System.Drawing.Point(28, 328)
-        Me.btnsegir.Name = "btnsegir"
-        Me.btnsegir.Size = New System.Drawing.Size(110, 24)
-        Me.btnsegir.TabIndex = 2
-        Me.btnsegir.Text = "<<Volver."
+        Me.btnvolver.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnvolver.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
+        Me.btnvolver.Location = New System.Drawing.Point(28, 328)
+        Me.btnvolver.Name = "btnvolver"
+        Me.btnvolver.Size = New System.Drawing.Size(110, 24)
+        Me.btnvolver.TabIndex = 2
+        Me.btnvolver.Text = "<<Volver."
         '
         'siguiente
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(629, 419)
-        Me.Controls.Add(Me.btnsegir)
+        Me.Controls.Add(Me.btnvolver)
         Me.Controls.Add(Me.panel)
         Me.Controls.Add(Me.ButtonX1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -207,6 +207,6 @@ Partial Class siguiente
     Friend WithEvents WindowsVersionValue As DevComponents.DotNetBar.LabelX
     Friend WithEvents InstallPathValue As DevComponents.DotNetBar.LabelX
     Friend WithEvents UserNameValue As DevComponents.DotNetBar.LabelX
-    Friend WithEvents btnsegir As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnvolver As DevComponents.DotNetBar.ButtonX
     Friend WithEvents ReflectionLabel1 As DevComponents.DotNetBar.Controls.ReflectionLabel
 End Class

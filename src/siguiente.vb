@@ -53,7 +53,7 @@ Public Class siguiente
         UserNameValue.Visible = False
         InstallPathValue.Visible = False
         WindowsVersionValue.Visible = False
-        btnsegir.Visible = False
+        btnvolver.Visible = False
         ButtonX1.Text = "Finalizar"
         panel.Text = ""
         Me.Text = "Todo Finalizado..."
@@ -64,7 +64,7 @@ Public Class siguiente
 
     End Sub
 
-    Private Sub btnsegir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsegir.Click
+    Private Sub btnvolver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnvolver.Click
         Me.Hide()
         Instalador.Show()
     End Sub

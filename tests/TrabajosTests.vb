@@ -87,7 +87,7 @@ Public Class TrabajosTests
     Private Sub AssertFinalizado()
         With My.Forms.siguiente
             Assert.True(.Visible)
-            Assert.False(.ComputerNameValue.Visible Or .InstallPathValue.Visible Or .btnsegir.Visible)
+            Assert.False(.ComputerNameValue.Visible Or .InstallPathValue.Visible Or .btnvolver.Visible)
             Assert.Equal("Finalizar", .ButtonX1.Text)
             Assert.Equal("Todo Finalizado...", .Text)
             Assert.True(.ReflectionLabel1.Visible)
@@ -197,7 +197,7 @@ Public Class TrabajosTests
     Public Sub BackReturnsToInstalador()
         Ejecutar(Sub()
                      Avanzar()
-                     My.Forms.siguiente.btnsegir.PerformClick()
+                     My.Forms.siguiente.btnvolver.PerformClick()
                      Assert.False(My.Forms.siguiente.Visible)
                      Assert.True(My.Forms.Instalador.Visible)
                  End Sub)
